@@ -39,55 +39,58 @@ Public Class Form1
 
         Dim readerOrders As XmlTextReader = New XmlTextReader("data.xml")
 
-        ' Nothing means external resources such as a DTD are not fetched.
-        readerOrders.XmlResolver = Nothing
-        readerOrders.WhitespaceHandling = WhitespaceHandling.None
+        Try
+            ' Nothing means external resources such as a DTD are not fetched.
+            readerOrders.XmlResolver = Nothing
+            readerOrders.WhitespaceHandling = WhitespaceHandling.None
 
 
-        'Skip the XML declaration node and move to the root node.
-        readerOrders.Read()
-        ' ReadChars returns the current element's content, child markup included, so the reader
-        ' must sit on the root element.
-        readerOrders.MoveToContent()
+            'Skip the XML declaration node and move to the root node.
+            readerOrders.Read()
+            ' ReadChars returns the current element's content, child markup included, so the reader
+            ' must sit on the root element.
+            readerOrders.MoveToContent()
 
-        'Make the char array one larger than the buffer size,
-        'leaving room for a null terminator.
-        chBuffer = New Char(curLen) {}
+            'Make the char array one larger than the buffer size,
+            'leaving room for a null terminator.
+            chBuffer = New Char(curLen) {}
 
-        'Clear the listbox and tetxbox that is used
-        'to display the incremental read.
-        Me.OutputWindow.Items.Clear()
-        Me.TextOutput.Text = ""
+            'Clear the listbox and tetxbox that is used
+            'to display the incremental read.
+            Me.OutputWindow.Items.Clear()
+            Me.TextOutput.Text = ""
 
-        'Read first buffer and add it as a string
-        'to the output window.
-        curPos = readerOrders.ReadChars(chBuffer, 0, curLen)
-        ' Only the first curPos chars are valid, since the last chunk is usually shorter than
-        ' curLen.
-        Dim orHere As String = New String(chBuffer, 0, curPos)
-        Me.OutputWindow.Items.Add(orHere)
-        Me.TextOutput.Text += orHere
-
-        'Now loop through subsequent chunks of data 
-        ' and add the buffered data to the output window.
-        While curPos > 0
-
-            'Clear last loop's data (if any).
-            Array.Clear(chBuffer, 0, curLen)
-
-            'Read the next chunk of data.
+            'Read first buffer and add it as a string
+            'to the output window.
             curPos = readerOrders.ReadChars(chBuffer, 0, curLen)
+            ' Only the first curPos chars are valid, since the last chunk is usually shorter than
+            ' curLen.
+            Dim orHere As String = New String(chBuffer, 0, curPos)
+            Me.OutputWindow.Items.Add(orHere)
+            Me.TextOutput.Text += orHere
 
-            Dim orHere2 As String = New String(chBuffer, 0, curPos)
+            'Now loop through subsequent chunks of data 
+            ' and add the buffered data to the output window.
+            While curPos > 0
 
-            'Add it to the output windows.
-            Me.OutputWindow.Items.Add(orHere2)
-            Me.TextOutput.Text += orHere2
+                'Clear last loop's data (if any).
+                Array.Clear(chBuffer, 0, curLen)
 
-        End While
+                'Read the next chunk of data.
+                curPos = readerOrders.ReadChars(chBuffer, 0, curLen)
 
-        'Tidy up - close the imput file.
-        readerOrders.Close()
+                Dim orHere2 As String = New String(chBuffer, 0, curPos)
+
+                'Add it to the output windows.
+                Me.OutputWindow.Items.Add(orHere2)
+                Me.TextOutput.Text += orHere2
+
+            End While
+
+        Finally
+            'Tidy up - close the imput file.
+            readerOrders.Close()
+        End Try
 
 
     End Sub
