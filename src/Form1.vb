@@ -65,9 +65,9 @@ Public Class Form1
             curPos = readerOrders.ReadChars(chBuffer, 0, curLen)
             ' Only the first curPos chars are valid, since the last chunk is usually shorter than
             ' curLen.
-            Dim orHere As String = New String(chBuffer, 0, curPos)
-            Me.OutputWindow.Items.Add(orHere)
-            Me.TextOutput.Text += orHere
+            Dim chunk As String = New String(chBuffer, 0, curPos)
+            Me.OutputWindow.Items.Add(chunk)
+            Me.TextOutput.Text += chunk
 
             'Now loop through subsequent chunks of data 
             ' and add the buffered data to the output window.
@@ -79,11 +79,11 @@ Public Class Form1
                 'Read the next chunk of data.
                 curPos = readerOrders.ReadChars(chBuffer, 0, curLen)
 
-                Dim orHere2 As String = New String(chBuffer, 0, curPos)
+                Dim nextChunk As String = New String(chBuffer, 0, curPos)
 
                 'Add it to the output windows.
-                Me.OutputWindow.Items.Add(orHere2)
-                Me.TextOutput.Text += orHere2
+                Me.OutputWindow.Items.Add(nextChunk)
+                Me.TextOutput.Text += nextChunk
 
             End While
 
