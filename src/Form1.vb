@@ -26,7 +26,7 @@ Public Class Form1
     Private Sub ButtonStartReading_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStartReading.Click
 
 
-        Dim curPos As Integer = 0
+        Dim charsRead As Integer = 0
         Dim curLen As Integer = 0
 
         'To assist with buffer management, always ensure
@@ -62,24 +62,24 @@ Public Class Form1
 
             'Read first buffer and add it as a string
             'to the output window.
-            curPos = readerOrders.ReadChars(chBuffer, 0, curLen)
-            ' Only the first curPos chars are valid, since the last chunk is usually shorter than
+            charsRead = readerOrders.ReadChars(chBuffer, 0, curLen)
+            ' Only the first charsRead chars are valid, since the last chunk is usually shorter than
             ' curLen.
-            Dim chunk As String = New String(chBuffer, 0, curPos)
+            Dim chunk As String = New String(chBuffer, 0, charsRead)
             Me.OutputWindow.Items.Add(chunk)
             Me.TextOutput.Text += chunk
 
             'Now loop through subsequent chunks of data 
             ' and add the buffered data to the output window.
-            While curPos > 0
+            While charsRead > 0
 
                 'Clear last loop's data (if any).
                 Array.Clear(chBuffer, 0, curLen)
 
                 'Read the next chunk of data.
-                curPos = readerOrders.ReadChars(chBuffer, 0, curLen)
+                charsRead = readerOrders.ReadChars(chBuffer, 0, curLen)
 
-                Dim nextChunk As String = New String(chBuffer, 0, curPos)
+                Dim nextChunk As String = New String(chBuffer, 0, charsRead)
 
                 'Add it to the output windows.
                 Me.OutputWindow.Items.Add(nextChunk)
